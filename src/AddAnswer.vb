@@ -1,0 +1,3 @@
+Public Class AddAnswer
+
+End Class

@@ -1,0 +1,3 @@
+Public Class AddQuestion
+
+End Class
