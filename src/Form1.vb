@@ -107,11 +107,10 @@ Public Class Form1
 
     Private Sub QuestionsDataGrid_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuestionsDataGrid.SelectionChanged
         If (QuestionsDataGrid.SelectedRows.Count <> 0) Then
-            ' This id is also used as a row index into question.Rows in AddAnswer and
-            ' DeleteQuestion, which holds only while ids match row positions.
             _selectedQuestionId = CInt(QuestionsDataGrid.SelectedRows.Item(0).Cells("question_Id").Value.ToString())
             SetAnswerDataSource()
         Else
+            _selectedQuestionId = -1
             AnswersDataGrid.DataSource = Nothing
         End If
     End Sub
@@ -147,6 +146,8 @@ Public Class Form1
                     Exit For
                 End If
             Next
+        Else
+            _selectedAnswerId = -1
         End If
 
     End Sub
@@ -177,7 +178,7 @@ Public Class Form1
             Dim addAnswerForm As New AddAnswer
             If addAnswerForm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 ' Convert.ToByte throws for points outside 0 to 255.
-                _questions.answer.AddanswerRow(addAnswerForm.AnswerTextBox.Text, Convert.ToByte(addAnswerForm.PointsNumericUpDown.Value), _questions.question.Rows(_selectedQuestionId))
+                _questions.answer.AddanswerRow(addAnswerForm.AnswerTextBox.Text, Convert.ToByte(addAnswerForm.PointsNumericUpDown.Value), _questions.question.Select(String.Format("question_Id = {0}", _selectedQuestionId))(0))
             End If
             SetAnswerDataSource()
         Else
@@ -199,12 +200,14 @@ Public Class Form1
         ElseIf _selectedAnswerId = -1 Then
             ShowMessage("Please select the answer to remove.", MessageBoxIcon.Warning)
         Else
+            ' Unbinding clears the selection, so the row is taken first.
+            Dim answerRows = _questions.answer.Select(String.Format("question_Id = {0}", _selectedQuestionId))
+            Dim answerRow = answerRows(_selectedAnswerId)
             ' The grid is unbound before the removal so it does not hold the removed row, then
             ' rebound.
             ClearAnswerDataSource()
 
-            Dim answerRows = _questions.answer.Select(String.Format("question_Id = {0}", _selectedQuestionId))
-            _questions.answer.RemoveanswerRow(answerRows(_selectedAnswerId))
+            _questions.answer.RemoveanswerRow(answerRow)
             SetAnswerDataSource()
 
         End If
@@ -212,8 +215,9 @@ Public Class Form1
 
     Private Sub DeleteQuestion()
         If _selectedQuestionId <> -1 Then
+            Dim questionRow = _questions.question.Select(String.Format("question_Id = {0}", _selectedQuestionId))(0)
             ClearQuestionsDataSource()
-            _questions.question.RemovequestionRow(_questions.question.Rows(_selectedQuestionId))
+            _questions.question.RemovequestionRow(questionRow)
             SetQuestionDataSource()
         Else
             ShowMessage("Please select the question to remove.", MessageBoxIcon.Warning)

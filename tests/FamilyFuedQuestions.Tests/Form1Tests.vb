@@ -74,8 +74,8 @@ Public Class Form1Tests
         Dim message As String = Nothing
         Press(buttonName,
             Sub(box)
-                ' Mono's message box draws its text itself and keeps it in this field.
-                message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                ' Mono's message box draws its text itself and keeps it in this field; other dialogs have none.
+                message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(box))
                 box.Close()
             End Sub)
         Return message
@@ -170,6 +170,41 @@ Public Class Form1Tests
         Press("RemoveAnswerButton")
 
         Assert.Equal({"a1"}, Texts("AnswersDataGrid"))
+    End Sub
+
+    <Fact>
+    Public Sub AfterARemovalTheSelectedQuestionIsFoundByItsId()
+        Start(Sample)
+        Press("RemoveQuestionButton")
+        SelectRow("QuestionsDataGrid", 0)
+        AddAnswer("x", 10)
+
+        Assert.Equal({"b1", "x"}, Texts("AnswersDataGrid"))
+        SelectRow("QuestionsDataGrid", 1)
+        Press("RemoveQuestionButton")
+        Assert.Equal({"B"}, Texts("QuestionsDataGrid"))
+    End Sub
+
+    <Fact>
+    Public Sub AfterRemoveQuestionNoQuestionIsSelected()
+        Start(Sample)
+        Press("RemoveQuestionButton")
+
+        Assert.Equal("Please make sure a question is selected before attempting to add an answer.", PressForMessage("AddAnswerButton"))
+        Press("SaveButton")
+        Assert.Equal(2, XDocument.Load("questions.xml").Descendants("answer").Count())
+    End Sub
+
+    <Fact>
+    Public Sub AfterRemoveAnswerOrAnotherQuestionNoAnswerIsSelected()
+        Start(Sample)
+        Press("RemoveAnswerButton")
+        Assert.Equal("Please select the answer to remove.", PressForMessage("RemoveAnswerButton"))
+
+        SelectRow("AnswersDataGrid", 0)
+        SelectRow("QuestionsDataGrid", 1)
+        Assert.Equal("Please select the answer to remove.", PressForMessage("RemoveAnswerButton"))
+        Assert.Equal({"b1"}, Texts("AnswersDataGrid"))
     End Sub
 
     <Fact>
