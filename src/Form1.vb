@@ -28,6 +28,8 @@ Public Class Form1
             End Try
 
             _questions.ReadXml(FileName)
+            ' ReadXml adds the rows; accepted, they are what Cancel returns to.
+            _questions.AcceptChanges()
         End If
 
         SetQuestionDataSource()
@@ -80,7 +82,11 @@ Public Class Form1
     End Sub
 
     Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+        ' The grids are unbound so they do not hold rows that RejectChanges drops, then rebound.
+        ClearQuestionsDataSource()
+        ClearAnswerDataSource()
         _questions.RejectChanges()
+        SetQuestionDataSource()
     End Sub
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
@@ -207,7 +213,8 @@ Public Class Form1
             ' rebound.
             ClearAnswerDataSource()
 
-            _questions.answer.RemoveanswerRow(answerRow)
+            ' Delete marks the row, so RejectChanges can bring it back.
+            answerRow.Delete()
             SetAnswerDataSource()
 
         End If
@@ -217,7 +224,7 @@ Public Class Form1
         If _selectedQuestionId <> -1 Then
             Dim questionRow = _questions.question.Select(String.Format("question_Id = {0}", _selectedQuestionId))(0)
             ClearQuestionsDataSource()
-            _questions.question.RemovequestionRow(questionRow)
+            questionRow.Delete()
             SetQuestionDataSource()
         Else
             ShowMessage("Please select the question to remove.", MessageBoxIcon.Warning)

@@ -51,22 +51,23 @@ Public Class Form1Tests
         grid.Rows(index).Selected = True
     End Sub
 
-    ' Presses the button; the dialog that it opens is handed to answer.
+    ' Presses the button; the dialog that it opens is handed to answer. An unexpected one fails the test.
     Private Sub Press(ByVal buttonName As String, Optional ByVal answer As Action(Of Form) = Nothing)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
-                If dialog IsNot Nothing Then
-                    timer.Stop()
-                    answer(dialog)
-                End If
-            End Sub
-        If answer IsNot Nothing Then
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
+                    If dialog IsNot Nothing Then
+                        timer.Stop()
+                        If answer Is Nothing Then
+                            Throw New InvalidOperationException("Unexpected dialog " & dialog.Name)
+                        End If
+                        answer(dialog)
+                    End If
+                End Sub
             timer.Start()
-        End If
-        Find(Of Button)(_form, buttonName).PerformClick()
-        timer.Dispose()
+            Find(Of Button)(_form, buttonName).PerformClick()
+        End Using
     End Sub
 
     ' Presses the button and returns the text of the message box that it shows, or Nothing.
@@ -239,6 +240,38 @@ Public Class Form1Tests
         Start()
         Assert.Equal({"Name a fruit"}, Texts("QuestionsDataGrid"))
         Assert.Equal({"Apple"}, Texts("AnswersDataGrid"))
+    End Sub
+
+    <Fact>
+    Public Sub CancelReturnsToTheSavedStateAndBothGridsShowIt()
+        ' What was loaded at the start stays.
+        Start(Sample)
+        Press("CancelButton")
+        Assert.Equal({"A", "B", "C"}, Texts("QuestionsDataGrid"))
+
+        ' Removed questions and answers come back after a Save.
+        Press("SaveButton")
+        SelectRow("QuestionsDataGrid", 0)
+        Press("RemoveQuestionButton")
+        SelectRow("QuestionsDataGrid", 0)
+        SelectRow("AnswersDataGrid", 0)
+        Press("RemoveAnswerButton")
+        Press("CancelButton")
+        SelectRow("QuestionsDataGrid", 0)
+        Assert.Equal({"a1", "a2"}, Texts("AnswersDataGrid"))
+        SelectRow("QuestionsDataGrid", 1)
+        Assert.Equal({"b1"}, Texts("AnswersDataGrid"))
+
+        ' Added rows go, and the grids hold none of them.
+        AddQuestion("Dropped")
+        SelectRow("QuestionsDataGrid", 3)
+        AddAnswer("d1", 5)
+        Press("CancelButton")
+        Assert.Equal({"A", "B", "C"}, Texts("QuestionsDataGrid"))
+        Assert.Empty(Texts("AnswersDataGrid"))
+        SelectRow("QuestionsDataGrid", 2)
+        Press("RemoveQuestionButton")
+        Assert.Equal({"A", "B"}, Texts("QuestionsDataGrid"))
     End Sub
 
     <Fact>
