@@ -25,12 +25,12 @@ Partial Class Form1
         Me.components = New System.ComponentModel.Container
         Me.QuestionsDataGrid = New System.Windows.Forms.DataGridView
         Me.QuestionsContextMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.RemoveSelectedRowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AddQuestionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RemoveQuestionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AnswersDataGrid = New System.Windows.Forms.DataGridView
         Me.AnswersContextMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.RemoveSelectedRowToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.AddAnswerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RemoveAnswerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CancelButton = New System.Windows.Forms.Button
         Me.SaveButton = New System.Windows.Forms.Button
         Me.ShowButton = New System.Windows.Forms.Button
@@ -67,21 +67,21 @@ Partial Class Form1
         '
         'QuestionsContextMenuStrip
         '
-        Me.QuestionsContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.RemoveSelectedRowToolStripMenuItem})
+        Me.QuestionsContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddQuestionToolStripMenuItem, Me.RemoveQuestionToolStripMenuItem})
         Me.QuestionsContextMenuStrip.Name = "QuestionsContextMenuStrip"
         Me.QuestionsContextMenuStrip.Size = New System.Drawing.Size(215, 48)
         '
-        'ToolStripMenuItem1
+        'AddQuestionToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(214, 22)
-        Me.ToolStripMenuItem1.Text = "Add New Question"
+        Me.AddQuestionToolStripMenuItem.Name = "AddQuestionToolStripMenuItem"
+        Me.AddQuestionToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
+        Me.AddQuestionToolStripMenuItem.Text = "Add New Question"
         '
-        'RemoveSelectedRowToolStripMenuItem
+        'RemoveQuestionToolStripMenuItem
         '
-        Me.RemoveSelectedRowToolStripMenuItem.Name = "RemoveSelectedRowToolStripMenuItem"
-        Me.RemoveSelectedRowToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
-        Me.RemoveSelectedRowToolStripMenuItem.Text = "Remove Selected Question"
+        Me.RemoveQuestionToolStripMenuItem.Name = "RemoveQuestionToolStripMenuItem"
+        Me.RemoveQuestionToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
+        Me.RemoveQuestionToolStripMenuItem.Text = "Remove Selected Question"
         '
         'AnswersDataGrid
         '
@@ -100,21 +100,21 @@ Partial Class Form1
         '
         'AnswersContextMenuStrip
         '
-        Me.AnswersContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.RemoveSelectedRowToolStripMenuItem1})
+        Me.AnswersContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddAnswerToolStripMenuItem, Me.RemoveAnswerToolStripMenuItem})
         Me.AnswersContextMenuStrip.Name = "AnswersContextMenuStrip"
         Me.AnswersContextMenuStrip.Size = New System.Drawing.Size(208, 48)
         '
-        'ToolStripMenuItem2
+        'AddAnswerToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(207, 22)
-        Me.ToolStripMenuItem2.Text = "Add New Answer"
+        Me.AddAnswerToolStripMenuItem.Name = "AddAnswerToolStripMenuItem"
+        Me.AddAnswerToolStripMenuItem.Size = New System.Drawing.Size(207, 22)
+        Me.AddAnswerToolStripMenuItem.Text = "Add New Answer"
         '
-        'RemoveSelectedRowToolStripMenuItem1
+        'RemoveAnswerToolStripMenuItem
         '
-        Me.RemoveSelectedRowToolStripMenuItem1.Name = "RemoveSelectedRowToolStripMenuItem1"
-        Me.RemoveSelectedRowToolStripMenuItem1.Size = New System.Drawing.Size(207, 22)
-        Me.RemoveSelectedRowToolStripMenuItem1.Text = "Remove Selected Answer"
+        Me.RemoveAnswerToolStripMenuItem.Name = "RemoveAnswerToolStripMenuItem"
+        Me.RemoveAnswerToolStripMenuItem.Size = New System.Drawing.Size(207, 22)
+        Me.RemoveAnswerToolStripMenuItem.Text = "Remove Selected Answer"
         '
         'CancelButton
         '
@@ -243,10 +243,10 @@ Partial Class Form1
     Friend WithEvents SaveButton As System.Windows.Forms.Button
     Friend WithEvents QuestionsContextMenuStrip As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents AnswersContextMenuStrip As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents RemoveSelectedRowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RemoveSelectedRowToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveQuestionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveAnswerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddQuestionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddAnswerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShowButton As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

@@ -121,19 +121,19 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub RemoveSelectedRowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSelectedRowToolStripMenuItem.Click
+    Private Sub RemoveQuestionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveQuestionToolStripMenuItem.Click
         DeleteQuestion()
     End Sub
 
-    Private Sub RemoveSelectedRowToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSelectedRowToolStripMenuItem1.Click
+    Private Sub RemoveAnswerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveAnswerToolStripMenuItem.Click
         DeleteAnswer()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub AddQuestionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddQuestionToolStripMenuItem.Click
         AddQuestion()
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub AddAnswerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddAnswerToolStripMenuItem.Click
         AddAnswer()
     End Sub
 
