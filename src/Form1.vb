@@ -113,7 +113,7 @@ Public Class Form1
 
     Private Sub QuestionsDataGrid_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuestionsDataGrid.SelectionChanged
         If (QuestionsDataGrid.SelectedRows.Count <> 0) Then
-            _selectedQuestionId = CInt(QuestionsDataGrid.SelectedRows.Item(0).Cells("question_Id").Value.ToString())
+            _selectedQuestionId = CInt(QuestionsDataGrid.SelectedRows.Item(0).Cells("question_Id").Value)
             SetAnswerDataSource()
         Else
             _selectedQuestionId = -1
